@@ -247,9 +247,9 @@ Public Class apfreq_v2
         If HoldDelayCount > 0 Then
             HoldDelayCount -= 1
         Else
-            ' OmitTbEvent is not set here, so each field rewritten by Double2Ctrl also goes
-            ' through TextChanged and raises freqchange, in addition to the send below.
+            OmitTbEvent = True
             AddOffset(HoldDelta)
+            OmitTbEvent = False
             send()
         End If
     End Sub

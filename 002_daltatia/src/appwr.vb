@@ -189,38 +189,9 @@ Public Class appwr
             Else
                 Dim sum As Integer = CInt(sender.Text)
             End If
-            Dim dVal As Double = APConv.StrToD(txtdbm_2.Text & txtdbm_1.Text & txtdbm_0.Text)
-            If btnplusminus.Text = "-" Then dVal = -dVal
-            If dVal > maxpwr_int Then
-                If APConv.ToStr(maxpwr_int).Length = 1 Then
-                    txtdbm_2.Text = "0"
-                    txtdbm_1.Text = "0"
-                    txtdbm_0.Text = APConv.ToStr(maxpwr_int).Chars(0)
-                ElseIf APConv.ToStr(maxpwr_int).Length = 2 Then
-                    txtdbm_2.Text = "0"
-                    txtdbm_1.Text = APConv.ToStr(maxpwr_int).Chars(0)
-                    txtdbm_0.Text = APConv.ToStr(maxpwr_int).Chars(1)
-                ElseIf APConv.ToStr(maxpwr_int).Length = 3 Then
-                    txtdbm_2.Text = APConv.ToStr(maxpwr_int).Chars(0)
-                    txtdbm_1.Text = APConv.ToStr(maxpwr_int).Chars(1)
-                    txtdbm_0.Text = APConv.ToStr(maxpwr_int).Chars(2)
-                End If
-            End If
-            If dVal < minpwr_int Then
-                If APConv.ToStr(minpwr_int).Length = 1 Then
-                    txtdbm_2.Text = "0"
-                    txtdbm_1.Text = "0"
-                    txtdbm_0.Text = APConv.ToStr(minpwr_int).Chars(0)
-                ElseIf APConv.ToStr(minpwr_int).Length = 2 Then
-                    txtdbm_2.Text = "0"
-                    txtdbm_1.Text = APConv.ToStr(minpwr_int).Chars(0)
-                    txtdbm_0.Text = APConv.ToStr(minpwr_int).Chars(1)
-                ElseIf APConv.ToStr(minpwr_int).Length = 3 Then
-                    txtdbm_2.Text = APConv.ToStr(minpwr_int).Chars(0)
-                    txtdbm_1.Text = APConv.ToStr(minpwr_int).Chars(1)
-                    txtdbm_0.Text = APConv.ToStr(minpwr_int).Chars(2)
-                End If
-            End If
+            Dim dVal As Double = textToValue()
+            If dVal > maxpwr_int Then setpwr(CInt(maxpwr_int), True)
+            If dVal < minpwr_int Then setpwr(CInt(minpwr_int), True)
 
             RaiseEvent pwrchange()
             Exit Sub

@@ -138,38 +138,8 @@ Public Class appwr_v2
             End If
             Dim val1 As Double = APConv.StrToD(txtdbm_2.Text & txtdbm_1.Text & txtdbm_0.Text)
             If btnplusminus.Text = "-" Then val1 = -val1
-            ' Each digit written here fires TextChanged and re-enters send with oks still True, so
-            ' pwrchange may be raised more than once for one clamp.
-            If val1 > maxpwr_int Then
-                If APConv.ToStr(maxpwr_int).Length = 1 Then
-                    txtdbm_2.Text = "0"
-                    txtdbm_1.Text = "0"
-                    txtdbm_0.Text = APConv.ToStr(maxpwr_int)(0)
-                ElseIf APConv.ToStr(maxpwr_int).Length = 2 Then
-                    txtdbm_2.Text = "0"
-                    txtdbm_1.Text = APConv.ToStr(maxpwr_int)(0)
-                    txtdbm_0.Text = APConv.ToStr(maxpwr_int)(1)
-                ElseIf APConv.ToStr(maxpwr_int).Length = 3 Then
-                    txtdbm_2.Text = APConv.ToStr(maxpwr_int)(0)
-                    txtdbm_1.Text = APConv.ToStr(maxpwr_int)(1)
-                    txtdbm_0.Text = APConv.ToStr(maxpwr_int)(2)
-                End If
-            End If
-            If val1 < minpwr_int Then
-                If APConv.ToStr(minpwr_int).Length = 1 Then
-                    txtdbm_2.Text = "0"
-                    txtdbm_1.Text = "0"
-                    txtdbm_0.Text = APConv.ToStr(minpwr_int)(0)
-                ElseIf APConv.ToStr(minpwr_int).Length = 2 Then
-                    txtdbm_2.Text = "0"
-                    txtdbm_1.Text = APConv.ToStr(minpwr_int)(0)
-                    txtdbm_0.Text = APConv.ToStr(minpwr_int)(1)
-                ElseIf APConv.ToStr(minpwr_int).Length = 3 Then
-                    txtdbm_2.Text = APConv.ToStr(minpwr_int)(0)
-                    txtdbm_1.Text = APConv.ToStr(minpwr_int)(1)
-                    txtdbm_0.Text = APConv.ToStr(minpwr_int)(2)
-                End If
-            End If
+            If val1 > maxpwr_int Then setpwr(CInt(maxpwr_int), True)
+            If val1 < minpwr_int Then setpwr(CInt(minpwr_int), True)
             RaiseEvent pwrchange()
             Exit Sub
 ER:

@@ -220,7 +220,9 @@ Public Class apsmall
             HoldDelayCount -= 1
             Exit Sub
         End If
+        OmitTbEvent = True
         AddOffset(HoldDelta)
+        OmitTbEvent = False
         send()
     End Sub
 
@@ -442,6 +444,8 @@ Public Class apsmall
             lblpoint.Location = New System.Drawing.Point(xloc, lblpoint.Location.Y)
             lblpoint.Visible = True
             xloc = xloc + 16
+        Else
+            lblpoint.Visible = False
         End If
 
         For i = 0 To DigitsFracI - 1 ' Fractional digits

@@ -310,7 +310,9 @@ Public Class daldara_freq
         If HoldDelayCount > 0 Then
             HoldDelayCount -= 1
         Else
+            OmitTbEvent = True
             AddOffset(HoldDelta)
+            OmitTbEvent = False
             send()
         End If
     End Sub

@@ -296,7 +296,9 @@ Public Class daldara_small
         If HoldDelayCount > 0 Then
             HoldDelayCount -= 1
         Else
+            OmitTbEvent = True
             AddOffset(HoldDelta)
+            OmitTbEvent = False
             send()
         End If
     End Sub
