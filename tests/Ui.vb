@@ -36,11 +36,16 @@ Public Module Ui
         Dim args As New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0)
         Dim raise = Sub(m As String) GetType(Control).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {args})
         raise("OnMouseDown")
+        Pump(ms)
+        raise("OnMouseUp")
+    End Sub
+
+    ''' <summary>Runs the message loop for ms milliseconds, so timers tick.</summary>
+    Public Sub Pump(ByVal ms As Integer)
         Dim until As Date = Now.AddMilliseconds(ms)
         While Now < until
             Application.DoEvents()
             Threading.Thread.Sleep(5)
         End While
-        raise("OnMouseUp")
     End Sub
 End Module

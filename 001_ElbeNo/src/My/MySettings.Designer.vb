@@ -50,6 +50,24 @@ Namespace My
                 Return CType(Me("GuiSupplier"), String)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("localhost")> _
+        Public ReadOnly Property InstrumentHost() As String
+            Get
+                Return CType(Me("InstrumentHost"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("5025")> _
+        Public ReadOnly Property InstrumentPort() As Integer
+            Get
+                Return CType(Me("InstrumentPort"), Integer)
+            End Get
+        End Property
     End Class
 End Namespace
 
