@@ -62,7 +62,7 @@ Public Class AboutBoxTests
     End Sub
 
     <Fact>
-    Public Sub OkAndCloseOnlyHide()
+    Public Sub OkAndUserCloseOnlyHideApplicationExitCloses()
         Using box As New AboutBox("")
             box.Show()
             Click(box, "btnOK")
@@ -73,7 +73,10 @@ Public Class AboutBoxTests
             Assert.False(box.IsDisposed)
             box.Show()
             Assert.True(box.Visible)
-            box.Hide()
+            Dim exitCall As New ComponentModel.CancelEventArgs()
+            Application.Exit(exitCall)
+            Assert.False(exitCall.Cancel)
+            Assert.True(box.IsDisposed)
         End Using
     End Sub
 End Class

@@ -63,12 +63,15 @@ Public NotInheritable Class AboutBox
     End Sub
 
     ''' <summary>
-    ''' Cancelling the close only hides the form, so the same instance can be shown again and is not
-    ''' disposed here.
+    ''' A close by the user is cancelled and only hides the form, so the same instance can be shown
+    ''' again and is not disposed here. Any other close, such as an application exit or Windows
+    ''' shutdown, goes ahead.
     ''' </summary>
     Private Sub AboutBox_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Me.Hide()
-        e.Cancel = True
+        If e.CloseReason = CloseReason.UserClosing Then
+            Me.Hide()
+            e.Cancel = True
+        End If
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object,
