@@ -13,6 +13,21 @@ Public Class ApsmallTests
             Type(c, "tb1", "1")
             Assert.Equal(15.1, c.GetVal(), 6)
             Assert.Equal(3, n)
+            Type(c, "tb0", "")
+            Assert.Equal(10.1, c.GetVal(), 6)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TypedNonDigitRestoresTheBoxesWithOneEvent()
+        Dim c As New apsmall With {.DigitsInt = 2, .MaxVal = 50}
+        Using Place(c)
+            Dim n As Integer
+            c.SetVal(12)
+            AddHandler c.ValueChanged, Sub() n += 1
+            AnsweringMessages(Sub() Type(c, "tb0", "x"))
+            Assert.Equal("12", Shown(c, "tb1", "tb0"))
+            Assert.Equal(1, n)
         End Using
     End Sub
 
@@ -28,6 +43,10 @@ Public Class ApsmallTests
             Assert.Equal(18, c.GetVal())
             c.SetVal(500)
             Assert.Equal(100, c.GetVal())
+            c.MinStep = 0.1
+            c.SetVal(0)
+            Click(c, "btnU0")
+            Assert.Equal(1, c.GetVal(), 6)
         End Using
     End Sub
 
@@ -70,6 +89,8 @@ Public Class Daldara_smallTests
             Click(c, "btnDK2")
             Assert.Equal(112.49, c.GetVal(), 6)
             Assert.Equal(3, n)
+            Type(c, "tb1", "")
+            Assert.Equal(102.49, c.GetVal(), 6)
         End Using
     End Sub
 
@@ -88,6 +109,10 @@ Public Class Daldara_smallTests
             Assert.Equal(90, c.GetVal())
             Click(c, "btnU0")
             Assert.Equal(100, c.GetVal())
+            c.MinStep = 2.5
+            c.SetVal(0)
+            Click(c, "btnU1")
+            Assert.Equal(10, c.GetVal())
         End Using
     End Sub
 
@@ -125,6 +150,8 @@ Public Class Daldara_bigTests
             Type(c, "tb0", "7")
             Assert.Equal(2007.1, c.GetVal(), 6)
             Assert.Equal(4, n)
+            Type(c, "tb1", "")
+            Assert.Equal(2007.1, c.GetVal(), 6)
         End Using
     End Sub
 
@@ -148,6 +175,9 @@ Public Class Daldara_bigTests
             Assert.Equal(5, c.GetVal())
             Click(c, "btnD0")
             Assert.Equal(0, c.GetVal())
+            c.MinStep = 2.5
+            Click(c, "btnU1")
+            Assert.Equal(10, c.GetVal())
         End Using
     End Sub
 End Class
@@ -166,6 +196,8 @@ Public Class FrequencyTests
             Type(c, "tb9", "2")
             Assert.Equal(2000999999.9, c.GetVal(), 3)
             Assert.Equal(4, n)
+            Type(c, "tb0", "")
+            Assert.Equal(2000999990.9, c.GetVal(), 3)
         End Using
     End Sub
 
@@ -182,6 +214,10 @@ Public Class FrequencyTests
             c.SetVal(1200)
             Click(c, "btnU0")
             Assert.Equal(1500, c.GetVal())
+            c.MinStep = 2.5
+            c.SetVal(1000)
+            Click(c, "btnU1")
+            Assert.Equal(1010, c.GetVal())
             c.Language = "русский"
             Assert.Equal("ГГц", Child(c, "lblghz").Text)
             Assert.Equal("гц", Child(c, "lblhz").Text)
@@ -204,6 +240,8 @@ Public Class FrequencyTests
             Type(c, "tb0", "9")
             Assert.Equal(2501009.5, c.GetVal(), 3)
             Assert.Equal(3, n)
+            Type(c, "tb1", "")
+            Assert.Equal(2501009.5, c.GetVal(), 3)
         End Using
     End Sub
 
@@ -221,7 +259,21 @@ Public Class FrequencyTests
             Assert.Equal(20000000000.0, c.GetVal())
             Assert.True(Child(c, "lblkhz").Visible And Child(c, "lblhz").Visible)
             Assert.False(Child(c, "tb4").Visible Or Child(c, "lblpoint").Visible)
+            c.MinStep = 0.1
+            c.SetVal(1000)
+            Click(c, "btnU0")
+            Assert.Equal(1001, c.GetVal(), 6)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub DesignerKeepsDigitsFracAndHoldDelaySetToOtherThanTheStartValue()
+        For Each c As Control In {New daldara_freq With {.DigitsFrac = 0, .HoldDelay = 3}, New apfreq_v2 With {.DigitsFrac = 0, .HoldDelay = 3}}
+            For Each name In {"DigitsFrac", "HoldDelay"}
+                Assert.True(ComponentModel.TypeDescriptor.GetProperties(c)(name).ShouldSerializeValue(c), c.GetType().Name & "." & name)
+            Next
+            c.Dispose()
+        Next
     End Sub
 End Class
 

@@ -13,6 +13,10 @@ Public Class AppwrTests
             Click(c, "btndbmm_0")
             Assert.Equal(95, c.getpwr())
             Assert.Equal(2, n)
+            c.setpwr(105)
+            Type(c, "txtdbm_1", "")
+            Click(c, "btndbmp_0")
+            Assert.Equal(110, c.getpwr())
         End Using
     End Sub
 
@@ -67,6 +71,10 @@ Public Class Appwr_v2Tests
             Click(c, "btndbmm_0")
             Assert.Equal(-130, c.getpwr())
             Assert.Equal(2, n)
+            c.setpwr(105)
+            Type(c, "txtdbm_1", "")
+            Click(c, "btndbmp_0")
+            Assert.Equal(110, c.getpwr())
         End Using
     End Sub
 

@@ -14,6 +14,10 @@ Public Class ApdcTests
             Click(c, "btnm_2")
             Assert.Equal("13.40", c.getdc())
             Assert.Equal(3, n)
+            c.setdc(10.5)
+            Type(c, "txtpulse_3", "")
+            Click(c, "btnm_2")
+            Assert.Equal("10.40", c.getdc())
         End Using
     End Sub
 
@@ -52,6 +56,11 @@ Public Class ApphaseTests
             Click(c, "btndbmp_0")
             Assert.Equal("1244", Shown(c, "txtdbm_2", "txtdbm_1", "txtdbm_0", "txtdbm_3"))
             Assert.Equal(2, n)
+            c.setphase(1053)
+            Type(c, "txtdbm_1", "")
+            Assert.Equal(105, c.getphase())
+            Click(c, "btndbmp_3")
+            Assert.Equal("1054", Shown(c, "txtdbm_2", "txtdbm_1", "txtdbm_0", "txtdbm_3"))
         End Using
     End Sub
 

@@ -30,6 +30,15 @@ Public Module Ui
         Return String.Concat(names.Select(Function(n) Child(c, n).Text))
     End Function
 
+    ''' <summary>Takes a step that opens a message box, and closes the box as its OK button does.</summary>
+    Public Sub AnsweringMessages(ByVal [step] As Action)
+        Using t As New Timer With {.Interval = 50}
+            AddHandler t.Tick, Sub() Application.OpenForms.OfType(Of Form)().Where(Function(f) f.Modal).ToList().ForEach(Sub(f) f.Close())
+            t.Start()
+            [step]()
+        End Using
+    End Sub
+
     ''' <summary>Presses a step button, holds it until the hold timer has stepped, and lets go.</summary>
     Public Sub Hold(ByVal c As Control, ByVal name As String, ByVal ms As Integer)
         Dim b As Control = Child(c, name)

@@ -29,6 +29,15 @@ Public Class APConv
         StrToUI16 = UInt16.Parse(Str, provider)
     End Function
 
+    ''' <summary>
+    ''' The text of a one-digit box, or "0" when the box is empty, so that the digits joined after
+    ''' it keep their places.
+    ''' </summary>
+    Friend Shared Function Digit(ByVal Str As String) As String
+        If Str = "" Then Return "0"
+        Return Str
+    End Function
+
     Public Shared Function ToStr(ByVal Value As Double) As String
         ToStr = Value.ToString(provider)
     End Function

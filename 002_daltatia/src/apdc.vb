@@ -158,8 +158,8 @@ Public Class apdc
                 Dim teest As Integer = CInt(sender.Text)
             End If
             ' Boxes are joined left to right, so 1,2,5,0 reads as 1250, which is 12.50 %. An empty
-            ' box drops out and shifts the remaining digits right.
-            Dim maxdc_int_proverka As Double = APConv.StrToD(txtpulse_4.Text & txtpulse_3.Text & txtpulse_2.Text & txtpulse_1.Text)
+            ' box counts as 0, so the remaining digits keep their places.
+            Dim maxdc_int_proverka As Double = APConv.StrToD(APConv.Digit(txtpulse_4.Text) & APConv.Digit(txtpulse_3.Text) & APConv.Digit(txtpulse_2.Text) & APConv.Digit(txtpulse_1.Text))
             ' Assigning changed digits below fires TextChanged on txtpulse_4, txtpulse_3 and
             ' txtpulse_2 and re-enters send while oks is True, so dcchange can be raised more than
             ' once for one correction.
@@ -227,7 +227,7 @@ metka:
         ' Keeps send from running on each of the four assignments, so partly written values are
         ' not checked. send runs once at the end instead.
         oks = False
-        Dim res As String = txtpulse_4.Text + txtpulse_3.Text + txtpulse_2.Text + txtpulse_1.Text
+        Dim res As String = APConv.Digit(txtpulse_4.Text) + APConv.Digit(txtpulse_3.Text) + APConv.Digit(txtpulse_2.Text) + APConv.Digit(txtpulse_1.Text)
         Dim res_int As Integer = APConv.StrToI32(res)
         res_int += val
         ' Only the upper limit is applied here; the lower one is left to send.
@@ -267,7 +267,7 @@ metka:
     ''' </summary>
     Private Sub decrease(ByVal val As Integer)
         oks = False
-        Dim res As String = txtpulse_4.Text + txtpulse_3.Text + txtpulse_2.Text + txtpulse_1.Text
+        Dim res As String = APConv.Digit(txtpulse_4.Text) + APConv.Digit(txtpulse_3.Text) + APConv.Digit(txtpulse_2.Text) + APConv.Digit(txtpulse_1.Text)
         Dim res_int As Integer = APConv.StrToI32(res)
         res_int -= val
         If res_int < mindc_int Then
@@ -350,7 +350,7 @@ metka:
     ''' removed, so 0105 gives "1.05" and 0005 gives "0.05".
     ''' </summary>
     Public Function getdc() As String
-        Dim res As String = txtpulse_4.Text & txtpulse_3.Text + "." & txtpulse_2.Text & txtpulse_1.Text
+        Dim res As String = APConv.Digit(txtpulse_4.Text) & APConv.Digit(txtpulse_3.Text) + "." & APConv.Digit(txtpulse_2.Text) & APConv.Digit(txtpulse_1.Text)
         If res.StartsWith("0") = True Then
             res = res.Remove(0, 1)
         End If

@@ -56,7 +56,7 @@ Public Class apfreq_v2
     End Property
 
     Dim digitsFrac_int As Integer = 3 'number of fractional digits
-    <System.ComponentModel.DefaultValue(0)> Public Property DigitsFrac() As Integer
+    <System.ComponentModel.DefaultValue(3)> Public Property DigitsFrac() As Integer
         Get
             Return digitsFrac_int
         End Get
@@ -87,7 +87,7 @@ Public Class apfreq_v2
     End Property
 
     Dim holddelay_int As Integer = 5 'number of hold tick befor timer start
-    <System.ComponentModel.DefaultValue(3)> Public Property HoldDelay() As Integer
+    <System.ComponentModel.DefaultValue(5)> Public Property HoldDelay() As Integer
         Get
             Return holddelay_int
         End Get
@@ -321,18 +321,20 @@ Public Class apfreq_v2
 
         Dim tmpstr As String = ""
         For n As Integer = 0 To 10
-            tmpstr &= tbInt(11 - n - 1).Text
+            tmpstr &= APConv.Digit(tbInt(11 - n - 1).Text)
         Next
         tmpstr &= APConv.DecimalSeparator
         For n As Integer = 0 To 2
-            tmpstr &= tbFrac(n).Text
+            tmpstr &= APConv.Digit(tbFrac(n).Text)
         Next
         ' If the text does not parse, the fields are rewritten from val_int and the last good
         ' value is returned after a message box.
         Try
             Ctrl2Double = APConv.StrToD(tmpstr)
         Catch ex As Exception
+            OmitTbEvent = True
             Double2Ctrl(val_int)
+            OmitTbEvent = False
             Ctrl2Double = val_int
             MsgBox("Enter numbers!!!", vbOKOnly, "Attention!!!")
             Exit Function
@@ -375,12 +377,12 @@ Public Class apfreq_v2
                 ElseIf Offset >= -MinStep And Offset < 0 Then
                     Offset = -MinStep
                 Else
-                    Offset = Offset - Offset Mod MinStep
+                    Offset = Offset - CDbl(CDec(Offset) Mod CDec(MinStep))
                 End If
             End If
             tmp = val_int + Offset
             ' Mod keeps the sign of tmp, so negative sums are cut towards zero.
-            tmp = tmp - (tmp Mod MinStep)
+            tmp = tmp - CDbl(CDec(tmp) Mod CDec(MinStep))
         Else
             tmp = val_int + Offset
         End If
@@ -416,9 +418,9 @@ Public Class apfreq_v2
 
     Sub setf(ByVal fq As String, Optional ByVal silent As Boolean = False)
         'Set new Frequency
-        OmitTbEvent = True
         ' The string goes through APConv.StrToD, the same parser as the fields, before clamping.
         val_int = APConv.StrToD(fq)
+        OmitTbEvent = True
         AddOffset(0)
         OmitTbEvent = False
         If Not silent Then send()

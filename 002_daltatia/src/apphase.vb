@@ -111,7 +111,7 @@ Public Class apphase
                 Dim p As Integer = CType(sender.Text, Integer)
             End If
             ' Only the three whole-degree fields go into s; the tenths field is not part of it.
-            Dim s As Double = APConv.StrToD(txtdbm_2.Text + txtdbm_1.Text + txtdbm_0.Text)
+            Dim s As Double = APConv.StrToD(APConv.Digit(txtdbm_2.Text) + APConv.Digit(txtdbm_1.Text) + APConv.Digit(txtdbm_0.Text))
 
             ' Anything above 360 whole degrees resets those three fields to zero and leaves the
             ' tenths digit as it is.
@@ -147,7 +147,7 @@ a:
         ' Off while the four fields are rewritten, so each TextChanged skips send. Otherwise send
         ' would check half-updated digits and raise phasechange up to four times.
         oks = False
-        Dim win As String = txtdbm_2.Text + txtdbm_1.Text + txtdbm_0.Text + txtdbm_3.Text
+        Dim win As String = APConv.Digit(txtdbm_2.Text) + APConv.Digit(txtdbm_1.Text) + APConv.Digit(txtdbm_0.Text) + APConv.Digit(txtdbm_3.Text)
         Dim s As Integer = APConv.StrToI32(win)
 
         s = s + val
@@ -188,7 +188,7 @@ a:
 
     Private Sub decreasedb(ByVal val As Integer)
         oks = False
-        Dim win As String = txtdbm_2.Text + txtdbm_1.Text + txtdbm_0.Text + txtdbm_3.Text
+        Dim win As String = APConv.Digit(txtdbm_2.Text) + APConv.Digit(txtdbm_1.Text) + APConv.Digit(txtdbm_0.Text) + APConv.Digit(txtdbm_3.Text)
         Dim s As Integer = APConv.StrToI32(win)
 
         s = s - val
@@ -271,7 +271,7 @@ a:
     ''' "012.3" becomes "12.3".
     ''' </summary>
     Public Function getphase() As Integer
-        Dim win As String = txtdbm_2.Text + txtdbm_1.Text + txtdbm_0.Text + APConv.DecimalSeparator + txtdbm_3.Text
+        Dim win As String = APConv.Digit(txtdbm_2.Text) + APConv.Digit(txtdbm_1.Text) + APConv.Digit(txtdbm_0.Text) + APConv.DecimalSeparator + APConv.Digit(txtdbm_3.Text)
         If win.StartsWith("0") Then win = win.Remove(0, 1)
         If win = "" Then win = "0"
         ' Converting Double to Integer rounds half to even: 123.4 gives 123, 123.5 gives 124 and

@@ -240,7 +240,7 @@ L0:         MsgBox("Enter numbers!!!", MsgBoxStyle.OkOnly, "Attention!!!")
         txtdbm_0.Text = res.Chars(4)
     End Sub
     Private Function textToValue() As Integer
-        Return APConv.StrToI32(btnplusminus.Text & txtdbm_3.Text & txtdbm_2.Text & txtdbm_1.Text & txtdbm_0.Text)
+        Return APConv.StrToI32(btnplusminus.Text & APConv.Digit(txtdbm_3.Text) & APConv.Digit(txtdbm_2.Text) & APConv.Digit(txtdbm_1.Text) & APConv.Digit(txtdbm_0.Text))
     End Function
 
     Private Sub increasedb(ByVal val As Integer)

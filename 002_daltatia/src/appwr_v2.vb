@@ -136,7 +136,7 @@ Public Class appwr_v2
                 ' to ER. A blank box is let through, and a single space is cleared.
                 val = sender.Text()
             End If
-            Dim val1 As Double = APConv.StrToD(txtdbm_2.Text & txtdbm_1.Text & txtdbm_0.Text)
+            Dim val1 As Double = APConv.StrToD(APConv.Digit(txtdbm_2.Text) & APConv.Digit(txtdbm_1.Text) & APConv.Digit(txtdbm_0.Text))
             If btnplusminus.Text = "-" Then val1 = -val1
             If val1 > maxpwr_int Then setpwr(CInt(maxpwr_int), True)
             If val1 < minpwr_int Then setpwr(CInt(minpwr_int), True)
@@ -173,7 +173,7 @@ ER:
     Private Sub increasedb(ByVal val As Integer)
         oks = False
         Dim pwr As Integer
-        Dim pwr_ As String = txtdbm_2.Text & txtdbm_1.Text & txtdbm_0.Text
+        Dim pwr_ As String = APConv.Digit(txtdbm_2.Text) & APConv.Digit(txtdbm_1.Text) & APConv.Digit(txtdbm_0.Text)
         pwr = APConv.StrToI32(pwr_)
         If btnplusminus.Text = "-" Then pwr = -pwr
         ' Under 0.5 stepping a step of one tenth becomes five tenths; the 10 and 100 steps are
@@ -224,7 +224,7 @@ ER:
     Private Sub decreasedb(ByVal val As Integer)
         oks = False
         Dim pwr As Integer
-        Dim pwr_ As String = txtdbm_2.Text & txtdbm_1.Text & txtdbm_0.Text
+        Dim pwr_ As String = APConv.Digit(txtdbm_2.Text) & APConv.Digit(txtdbm_1.Text) & APConv.Digit(txtdbm_0.Text)
         pwr = APConv.StrToI32(pwr_)
 
         If btnplusminus.Text = "-" Then pwr = -pwr
@@ -318,7 +318,7 @@ ER:
     ''' Returns tenths of a dBm: boxes 1, 2, 5 with "-" give -125. All three boxes empty give 0.
     ''' </summary>
     Public Function getpwr() As Integer
-        Dim pwr_ As String = txtdbm_2.Text & txtdbm_1.Text & txtdbm_0.Text
+        Dim pwr_ As String = APConv.Digit(txtdbm_2.Text) & APConv.Digit(txtdbm_1.Text) & APConv.Digit(txtdbm_0.Text)
         If pwr_.StartsWith("0") Then pwr_ = pwr_.Remove(0, 1)
         If pwr_ = "" Then pwr_ = "0"
         Dim pwr As Double = APConv.StrToD(pwr_)

@@ -294,9 +294,9 @@ Public Class apsmall
         Dim i As Integer
 
         For i = 0 To 9
-            ' The most significant box comes first: i = 0 reads tbInt(9). An emptied box adds
-            ' nothing, so the digits above it move down one place; boxes 1, empty, 3 read as 13.
-            outstr = outstr & tbInt(10 - i - 1).Text
+            ' The most significant box comes first: i = 0 reads tbInt(9). An emptied box counts
+            ' as 0, so the digits above it keep their places; boxes 1, empty, 3 read as 103.
+            outstr = outstr & APConv.Digit(tbInt(10 - i - 1).Text)
         Next i
 
         ' Hidden boxes are read too, so DigitsInt and DigitsFrac limit only what is shown. MaxVal
@@ -304,7 +304,7 @@ Public Class apsmall
         outstr = outstr & APConv.DecimalSeparator
 
         For i = 0 To 4
-            outstr = outstr & tbFrac(i).Text
+            outstr = outstr & APConv.Digit(tbFrac(i).Text)
         Next i
 
         Try
@@ -313,7 +313,9 @@ Public Class apsmall
         Catch ex As Exception
             ' On a parse failure the boxes are rewritten from the last good value, and that value
             ' is returned.
+            OmitTbEvent = True
             Double2Ctrl(ValI)
+            OmitTbEvent = False
             outdbl = ValI
             MsgBox("Enter numbers!!!", , "Attention!!!")
         End Try
@@ -367,13 +369,13 @@ Public Class apsmall
                     ' Offsets larger than one step are cut to a whole number of steps; with
                     ' MinStep 3, an offset of 10 gives 9. Offsets up to one step become exactly
                     ' one step, so every press moves the value.
-                    Offset = Offset - Offset Mod MinStep
+                    Offset = Offset - CDbl(CDec(Offset) Mod CDec(MinStep))
                 End If
             End If
             NewVal = ValI + Offset
             ' Mod keeps the sign of the dividend, so the value is snapped toward zero. With
             ' MinStep 3, 7 becomes 6 and -7 becomes -6.
-            NewVal = NewVal - NewVal Mod MinStep
+            NewVal = NewVal - CDbl(CDec(NewVal) Mod CDec(MinStep))
         Else
             NewVal = ValI + Offset
 

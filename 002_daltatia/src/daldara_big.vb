@@ -462,11 +462,11 @@ Public Class daldara_big
         For i = 0 To 10
             ' Builds the string from tb10 down to tb0. Hidden digits are included, which is why
             ' Double2Ctrl keeps every box filled.
-            s += tbInt(11 - i - 1).Text
+            s += APConv.Digit(tbInt(11 - i - 1).Text)
         Next
         s += APConv.DecimalSeparator
         For i = 0 To 4
-            s += tbFrac(i).Text
+            s += APConv.Digit(tbFrac(i).Text)
         Next
         Dim d As Double
 
@@ -475,7 +475,9 @@ Public Class daldara_big
             If btnSign.Text = "-" Then d = -d
         Catch ex As Exception
             ' Restores the display from the last good value and keeps that value.
+            OmitTbEvent = True
             Double2Ctrl(ValI)
+            OmitTbEvent = False
             d = ValI
             MsgBox("Enter numbers!!!", , "Attention!!!")
         End Try
@@ -517,9 +519,9 @@ Public Class daldara_big
                 Else
                     ' Snapping runs only when MinStep rounds to a nonzero Int64.
                     If Convert.ToInt64(MinStep) <> 0 Then
-                        ' Reduces Offset to (Int64(Offset) \ Int64(MinStep)) * MinStep. For
-                        ' example, with MinStep 5 an offset of 100 stays 100.
-                        Offset -= Offset - (Convert.ToInt64(Offset) \ Convert.ToInt64(MinStep)) * Me.MinStep
+                        ' Cuts Offset down to a whole number of MinStep. For example, with MinStep 5
+                        ' an offset of 100 stays 100, and with MinStep 2.5 an offset of 10 stays 10.
+                        Offset -= CDbl(CDec(Offset) Mod CDec(Me.MinStep))
                     End If
                 End If
             End If
@@ -527,7 +529,7 @@ Public Class daldara_big
             If Convert.ToInt64(MinStep) <> 0 Then
                 ' Snaps the result toward zero onto the step grid. For example, with MinStep 5 a
                 ' value of 7 becomes 5, and -7 becomes -5.
-                res -= (res - (Convert.ToInt64(res) \ Convert.ToInt64(MinStep)) * Me.MinStep)
+                res -= CDbl(CDec(res) Mod CDec(Me.MinStep))
             End If
         Else
             res = ValI + Offset

@@ -202,7 +202,7 @@ Public Class daldara_freq
         End Set
     End Property
 
-    <System.ComponentModel.DefaultValue(0)> _
+    <System.ComponentModel.DefaultValue(3)> _
     Public Property DigitsFrac() As Integer
         Get
             Return digitsFrac_int
@@ -234,7 +234,7 @@ Public Class daldara_freq
         End Set
     End Property
 
-    <System.ComponentModel.DefaultValue(3)> _
+    <System.ComponentModel.DefaultValue(5)> _
     Public Property HoldDelay() As Integer
         Get
             Return holddelay_int
@@ -375,11 +375,11 @@ Public Class daldara_freq
         For i As Integer = 0 To 10
             ' Most significant first. With tb10 = "1" and all other boxes "0" this yields
             ' "10000000000.000", i.e. 1e10. Hidden digit boxes are read too.
-            str = str + tbInt(10 - i).Text
+            str = str + APConv.Digit(tbInt(10 - i).Text)
         Next
         str = str + APConv.DecimalSeparator
         For i As Integer = 0 To 2
-            str = str + tbFrac(i).Text
+            str = str + APConv.Digit(tbFrac(i).Text)
         Next
         Dim result As Double
         Try
@@ -387,7 +387,9 @@ Public Class daldara_freq
             ' is returned.
             result = APConv.StrToD(str)
         Catch ex As Exception
+            OmitTbEvent = True
             Double2Ctrl(val_int)
+            OmitTbEvent = False
             result = val_int
             MsgBox("Enter numbers!!!", , "Attention!!!")
         End Try
@@ -416,8 +418,8 @@ Public Class daldara_freq
     Private Sub AddOffset(ByVal Offset As Double)
         ' it is neccessary to make correction for freerunning
         Dim tmpval As Double
-        ' With MinStep > 0, both the offset and the sum are truncated to a multiple of MinStep
-        ' through Int64 division. If MinStep rounds to 0 as Int64, that truncation is skipped.
+        ' With MinStep > 0, both the offset and the sum are truncated toward zero to a multiple of
+        ' MinStep. If MinStep rounds to 0 as Int64, that truncation is skipped.
         If MinStep > 0 Then
             ' correction of offset
             ' check minimal step
@@ -431,13 +433,13 @@ Public Class daldara_freq
                 Else
                     ' Equivalent to Offset = (Offset \ MinStep) * MinStep. E.g. Offset 1000 with
                     ' MinStep 300 gives 900.
-                    If Convert.ToInt64(MinStep) <> 0 Then Offset -= Offset - (Convert.ToInt64(Offset) \ Convert.ToInt64(MinStep)) * MinStep
+                    If Convert.ToInt64(MinStep) <> 0 Then Offset -= CDbl(CDec(Offset) Mod CDec(MinStep))
                 End If
             End If
             ' adding offset to value
             tmpval = val_int + Offset
             'correction from freerunning
-            If Convert.ToInt64(MinStep) <> 0 Then tmpval -= tmpval - (Convert.ToInt64(tmpval) \ Convert.ToInt64(MinStep)) * MinStep
+            If Convert.ToInt64(MinStep) <> 0 Then tmpval -= CDbl(CDec(tmpval) Mod CDec(MinStep))
         Else   'without minimal step
             tmpval = val_int + Offset     ' adding offset to value
         End If

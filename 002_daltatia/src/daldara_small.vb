@@ -358,9 +358,9 @@ Public Class daldara_small
         Dim s As String = ""
         ' Reads from tbInt(10) down to tbInt(0), so the most significant digit comes first. Hidden
         ' columns are included.
-        For i = 0 To 10 : s &= tbInt(MAX_DIGITS - i - 1).Text : Next
+        For i = 0 To 10 : s &= APConv.Digit(tbInt(MAX_DIGITS - i - 1).Text) : Next
         s &= APConv.DecimalSeparator
-        For i = 0 To 5 : s &= tbFrac(i).Text : Next
+        For i = 0 To 5 : s &= APConv.Digit(tbFrac(i).Text) : Next
         Dim ValDbl As Double
         Try
             ValDbl = APConv.StrToD(s)
@@ -369,7 +369,9 @@ Public Class daldara_small
         Catch ex As Exception
             ' On unparsable input, the digits are restored from the last accepted value, and that
             ' value is kept.
+            OmitTbEvent = True
             Double2Ctrl(ValI)
+            OmitTbEvent = False
             ValDbl = ValI
             MsgBox("Enter numbers!!!", MsgBoxStyle.OkOnly, "Attention!!!")
         End Try
@@ -404,14 +406,14 @@ Public Class daldara_small
                     ' Snaps the step to a whole multiple of MinStep, truncated toward zero: Offset
                     ' 100 with MinStep 30 gives 3 * 30 = 90. This only runs when MinStep rounds to
                     ' at least 1. Smaller steps skip snapping.
-                    Offset = Offset - ((Offset - (CLng(Offset) \ CLng(MinStep)) * MinStep))
+                    Offset = Offset - CDbl(CDec(Offset) Mod CDec(MinStep))
                 End If
             End If
             ValDbl = ValI + Offset
             If CLng(MinStep) <> 0 Then
                 ' Snaps the result to a multiple of MinStep, toward zero: 95 becomes 90 and -95
                 ' becomes -90 with MinStep 30.
-                ValDbl = ValDbl - (ValDbl - (CLng(ValDbl) \ CLng(MinStep)) * MinStep)
+                ValDbl = ValDbl - CDbl(CDec(ValDbl) Mod CDec(MinStep))
             End If
         Else : ValDbl = ValI + Offset
         End If
