@@ -16,7 +16,7 @@ Public NotInheritable Class AboutBox
 
         ' The build number is read as a day count added to the fixed OLE Automation date offset,
         ' e.g. build 100 gives OADate 40279.
-        buildDate = Date.FromOADate(Val(My.Application.Info.Version.Build) + offset)
+        buildDate = Date.FromOADate(My.Application.Info.Version.Build + offset)
 
         lblDate.Text = buildDate.ToString("dd-MM-yy")
 

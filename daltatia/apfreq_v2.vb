@@ -223,10 +223,9 @@ Public Class apfreq_v2
     Private Sub Button_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnU0.MouseDown, btnU1.MouseDown, btnU2.MouseDown, btnU3.MouseDown, btnU4.MouseDown, btnU5.MouseDown, btnU6.MouseDown, btnU7.MouseDown, btnU8.MouseDown, btnU9.MouseDown, btnU10.MouseDown, _
         btnD0.MouseDown, btnD1.MouseDown, btnD2.MouseDown, btnD3.MouseDown, btnD4.MouseDown, btnD5.MouseDown, btnD6.MouseDown, btnD7.MouseDown, btnD8.MouseDown, btnD9.MouseDown, btnD10.MouseDown, _
         btnUK3.MouseDown, btnDK3.MouseDown, btnUK2.MouseDown, btnDK2.MouseDown, btnUK1.MouseDown, btnDK1.MouseDown
-        Dim OffsetValue As Double = FindBtnOffsetValue(sender)
         ' MouseDown only arms the repeat. The first step comes from Click. With a 100 ms interval
         ' and HoldDelay 5, repeats start on the sixth tick, about 600 ms after the press.
-        HoldDelta = OffsetValue
+        HoldDelta = FindBtnOffsetValue(sender)
         HoldDelayCount = holddelay_int
         tHold.Start()
     End Sub
@@ -428,7 +427,7 @@ Public Class apfreq_v2
 
     Function getfreq() As String
         'Get Frequency
-        Return CStr(APConv.ToStr(Ctrl2Double(), digitsInt_int, digitsFrac_int))
+        Return APConv.ToStr(Ctrl2Double(), digitsInt_int, digitsFrac_int)
     End Function
 
     ''' <summary>

@@ -381,7 +381,7 @@ Public Class daldara_small
     Private Sub Double2Ctrl(ByVal ValDbl As Double)
         ' The code below needs a fixed-width string: an optional "-", then 11 integer digits, the
         ' separator, then 6 fraction digits.
-        Dim s As String = APConv.ToStr(ValDbl, MAX_DIGITS, 6)
+        Dim s As String = APConv.ToStr(ValDbl, MAX_DIGITS, MAX_DIGITS_FRAC)
         If s.Substring(0, 1) = "-" Then
             s = s.Substring(1)
             btnSign.Text = "-"
@@ -389,7 +389,7 @@ Public Class daldara_small
         End If
         For i = 0 To 10 : tbInt(i).Text = s.Substring(MAX_DIGITS - i - 1, 1) : Next
         ' Fraction digits start after the 11 integer characters and the separator.
-        For i = 0 To 5 : tbFrac(i).Text = s.Substring(11 + 1 + i, 1) : Next
+        For i = 0 To 5 : tbFrac(i).Text = s.Substring(MAX_DIGITS + 1 + i, 1) : Next
     End Sub
 
     Private Sub AddOffset(ByVal Offset As Double)
