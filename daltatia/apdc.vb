@@ -99,39 +99,39 @@ Public Class apdc
     ''' Click still fires when a held button is released over it, so a held press ends with one more
     ''' step than the timer gave.
     ''' </summary>
-    Private Sub btndbmp_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnp_4.Click
+    Private Sub btnp_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnp_4.Click
         increase(1000)
     End Sub
 
-    Private Sub btndbmp_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnp_3.Click
+    Private Sub btnp_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnp_3.Click
         increase(100)
     End Sub
 
-    Private Sub btndbmp_0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnp_2.Click
+    Private Sub btnp_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnp_2.Click
         increase(10)
     End Sub
 
-    Private Sub btndbmm_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnm_4.Click
+    Private Sub btnm_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnm_4.Click
         decrease(1000)
     End Sub
 
-    Private Sub btndbmm_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnm_3.Click
+    Private Sub btnm_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnm_3.Click
         decrease(100)
     End Sub
 
-    Private Sub btndbmm_0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnm_2.Click
+    Private Sub btnm_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnm_2.Click
         decrease(10)
     End Sub
 
-    Private Sub txtdbm_2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtpulse_4.TextChanged
+    Private Sub txtpulse_4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtpulse_4.TextChanged
         send(txtpulse_4)
     End Sub
 
-    Private Sub txtdbm_1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtpulse_3.TextChanged
+    Private Sub txtpulse_3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtpulse_3.TextChanged
         send(txtpulse_3)
     End Sub
 
-    Private Sub txtdbm_0_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtpulse_2.TextChanged
+    Private Sub txtpulse_2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtpulse_2.TextChanged
         send(txtpulse_2)
     End Sub
 
@@ -418,57 +418,57 @@ metka:
     ''' Buttons map to timers in reverse digit order: btnp_4, the thousands digit, uses t_1_p, and
     ''' btnp_1 uses t_4_p.
     ''' </summary>
-    Private Sub btndbmp_2_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnp_4.MouseDown
+    Private Sub btnp_4_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnp_4.MouseDown
         i = 0
         t_1_p.Start()
     End Sub
 
-    Private Sub btndbmp_2_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnp_4.MouseUp
+    Private Sub btnp_4_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnp_4.MouseUp
         t_1_p.Stop()
     End Sub
 
-    Private Sub btndbmm_2_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnm_4.MouseDown
+    Private Sub btnm_4_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnm_4.MouseDown
         i = 0
         t_1_m.Start()
     End Sub
 
-    Private Sub btndbmm_2_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnm_4.MouseUp
+    Private Sub btnm_4_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnm_4.MouseUp
         t_1_m.Stop()
     End Sub
 
-    Private Sub btndbmp_1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnp_3.MouseDown
+    Private Sub btnp_3_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnp_3.MouseDown
         i = 0
         t_2_p.Start()
     End Sub
 
-    Private Sub btndbmp_1_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnp_3.MouseUp
+    Private Sub btnp_3_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnp_3.MouseUp
         t_2_p.Stop()
     End Sub
 
-    Private Sub btndbmm_1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnm_3.MouseDown
+    Private Sub btnm_3_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnm_3.MouseDown
         i = 0
         t_2_m.Start()
     End Sub
 
-    Private Sub btndbmm_1_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnm_3.MouseUp
+    Private Sub btnm_3_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnm_3.MouseUp
         t_2_m.Stop()
     End Sub
 
-    Private Sub btndbmp_0_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnp_2.MouseDown
+    Private Sub btnp_2_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnp_2.MouseDown
         i = 0
         t_3_p.Start()
     End Sub
 
-    Private Sub btndbmp_0_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnp_2.MouseUp
+    Private Sub btnp_2_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnp_2.MouseUp
         t_3_p.Stop()
     End Sub
 
-    Private Sub btndbmm_0_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnm_2.MouseDown
+    Private Sub btnm_2_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnm_2.MouseDown
         i = 0
         t_3_m.Start()
     End Sub
 
-    Private Sub btndbmm_0_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnm_2.MouseUp
+    Private Sub btnm_2_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btnm_2.MouseUp
         t_3_m.Stop()
     End Sub
 

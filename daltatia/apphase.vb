@@ -389,7 +389,7 @@ a:
         t_3_m.Stop()
     End Sub
 
-    Private Sub apdc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub apphase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 
     ''' <summary>
