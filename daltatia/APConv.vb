@@ -38,6 +38,14 @@ Public Class APConv
         Return Str
     End Function
 
+    ''' <summary>
+    ''' Value cut toward zero to a whole multiple of StepSize: 7 with 3 gives 6, -7 gives -6. The
+    ''' remainder is taken in Decimal, so a step such as 0.1 or 2.5 divides exactly.
+    ''' </summary>
+    Friend Shared Function TruncateToStep(ByVal Value As Double, ByVal StepSize As Double) As Double
+        Return Value - CDbl(CDec(Value) Mod CDec(StepSize))
+    End Function
+
     Public Shared Function ToStr(ByVal Value As Double) As String
         ToStr = Value.ToString(provider)
     End Function

@@ -376,12 +376,12 @@ Public Class apfreq_v2
                 ElseIf Offset >= -MinStep And Offset < 0 Then
                     Offset = -MinStep
                 Else
-                    Offset = Offset - CDbl(CDec(Offset) Mod CDec(MinStep))
+                    Offset = APConv.TruncateToStep(Offset, MinStep)
                 End If
             End If
             tmp = val_int + Offset
             ' Mod keeps the sign of tmp, so negative sums are cut towards zero.
-            tmp = tmp - CDbl(CDec(tmp) Mod CDec(MinStep))
+            tmp = APConv.TruncateToStep(tmp, MinStep)
         Else
             tmp = val_int + Offset
         End If

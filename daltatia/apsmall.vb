@@ -369,13 +369,13 @@ Public Class apsmall
                     ' Offsets larger than one step are cut to a whole number of steps; with
                     ' MinStep 3, an offset of 10 gives 9. Offsets up to one step become exactly
                     ' one step, so every press moves the value.
-                    Offset = Offset - CDbl(CDec(Offset) Mod CDec(MinStep))
+                    Offset = APConv.TruncateToStep(Offset, MinStep)
                 End If
             End If
             NewVal = ValI + Offset
             ' Mod keeps the sign of the dividend, so the value is snapped toward zero. With
             ' MinStep 3, 7 becomes 6 and -7 becomes -6.
-            NewVal = NewVal - CDbl(CDec(NewVal) Mod CDec(MinStep))
+            NewVal = APConv.TruncateToStep(NewVal, MinStep)
         Else
             NewVal = ValI + Offset
 

@@ -521,7 +521,7 @@ Public Class daldara_big
                     If Convert.ToInt64(MinStep) <> 0 Then
                         ' Cuts Offset down to a whole number of MinStep. For example, with MinStep 5
                         ' an offset of 100 stays 100, and with MinStep 2.5 an offset of 10 stays 10.
-                        Offset -= CDbl(CDec(Offset) Mod CDec(Me.MinStep))
+                        Offset = APConv.TruncateToStep(Offset, Me.MinStep)
                     End If
                 End If
             End If
@@ -529,7 +529,7 @@ Public Class daldara_big
             If Convert.ToInt64(MinStep) <> 0 Then
                 ' Snaps the result toward zero onto the step grid. For example, with MinStep 5 a
                 ' value of 7 becomes 5, and -7 becomes -5.
-                res -= CDbl(CDec(res) Mod CDec(Me.MinStep))
+                res = APConv.TruncateToStep(res, Me.MinStep)
             End If
         Else
             res = ValI + Offset

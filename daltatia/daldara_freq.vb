@@ -433,13 +433,13 @@ Public Class daldara_freq
                 Else
                     ' Equivalent to Offset = (Offset \ MinStep) * MinStep. E.g. Offset 1000 with
                     ' MinStep 300 gives 900.
-                    If Convert.ToInt64(MinStep) <> 0 Then Offset -= CDbl(CDec(Offset) Mod CDec(MinStep))
+                    If Convert.ToInt64(MinStep) <> 0 Then Offset = APConv.TruncateToStep(Offset, MinStep)
                 End If
             End If
             ' adding offset to value
             tmpval = val_int + Offset
             'correction from freerunning
-            If Convert.ToInt64(MinStep) <> 0 Then tmpval -= CDbl(CDec(tmpval) Mod CDec(MinStep))
+            If Convert.ToInt64(MinStep) <> 0 Then tmpval = APConv.TruncateToStep(tmpval, MinStep)
         Else   'without minimal step
             tmpval = val_int + Offset     ' adding offset to value
         End If

@@ -406,14 +406,14 @@ Public Class daldara_small
                     ' Snaps the step to a whole multiple of MinStep, truncated toward zero: Offset
                     ' 100 with MinStep 30 gives 3 * 30 = 90. This only runs when MinStep rounds to
                     ' at least 1. Smaller steps skip snapping.
-                    Offset = Offset - CDbl(CDec(Offset) Mod CDec(MinStep))
+                    Offset = APConv.TruncateToStep(Offset, MinStep)
                 End If
             End If
             ValDbl = ValI + Offset
             If CLng(MinStep) <> 0 Then
                 ' Snaps the result to a multiple of MinStep, toward zero: 95 becomes 90 and -95
                 ' becomes -90 with MinStep 30.
-                ValDbl = ValDbl - CDbl(CDec(ValDbl) Mod CDec(MinStep))
+                ValDbl = APConv.TruncateToStep(ValDbl, MinStep)
             End If
         Else : ValDbl = ValI + Offset
         End If
